@@ -152,6 +152,7 @@ Public Class FormTests
     Public Sub QuitterEndsTheProgram()
         Dim program As Process = Nothing
         Dim window = StartProgram(program)
+        Assert.NotNull(window)
         Click(window, 41, 14)
         Click(window, 74, 61)
         Dim ended = program.WaitForExit(10000)
