@@ -48,14 +48,22 @@ Public Class FormTests
         timer.Dispose()
     End Sub
 
+    'A file in a folder of its own: with no pictures beside it, Mono's file dialog starts no
+    'thumbnail thread, which can deadlock with an Open clicked at once.
+    Private Function NewFile() As String
+        Dim file = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName, "chanson.mp3")
+        IO.File.WriteAllText(file, "")
+        Return file
+    End Function
+
     <Fact>
     Public Sub OpenFilePlaysTheChosenFileAndCancelChangesNothing()
         Dim main = ShownForm1()
-        Dim file = IO.Path.GetTempFileName()
+        Dim file = NewFile()
         main.OpenFileDialog1.FileName = file
         AnswerDialog(AddressOf main.OuvrireToolStripMenuItem.PerformClick, True)
         Assert.Equal(file, main.AxWindowsMediaPlayer1.URL)
-        main.OpenFileDialog1.FileName = IO.Path.GetTempFileName()
+        main.OpenFileDialog1.FileName = NewFile()
         AnswerDialog(AddressOf main.OuvrireToolStripMenuItem.PerformClick, False)
         Assert.Equal(file, main.AxWindowsMediaPlayer1.URL)
     End Sub
@@ -78,7 +86,7 @@ Public Class FormTests
         Assert.True(main.IsDisposed)
         Dim mini = Forms.Form2
         Assert.True(mini.Visible)
-        Dim file = IO.Path.GetTempFileName()
+        Dim file = NewFile()
         mini.OpenFileDialog1.FileName = file
         AnswerDialog(AddressOf mini.Button1.PerformClick, True)
         Assert.Equal(file, mini.AxWindowsMediaPlayer1.URL)
